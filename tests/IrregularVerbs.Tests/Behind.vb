@@ -6,7 +6,7 @@
 ''' </summary>
 Module Behind
 
-    Private shippedVerbs As String = File.ReadAllText(verbFile())
+    Private shippedVerbs As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "shipped-verbs.txt"))
 
     ''' <summary>
     ''' Closes what an earlier test left open, puts back the shipped verb file and calls main().
@@ -15,6 +15,8 @@ Module Behind
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' Takes the quit that an earlier test's Application.Exit leaves, so it can't end a dialog.
+        Application.DoEvents()
         File.WriteAllText(verbFile(), shippedVerbs)
         examFrame = Nothing
         Module1.main()
