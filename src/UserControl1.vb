@@ -89,21 +89,22 @@ Public Class UserControl1
     Private progDone As Boolean = False
     Private allDone As Boolean = False
     ''' <summary>
-    ''' Field initializers run before the constructor body, so each counter takes numTries once,
-    ''' when the row is created.
+    ''' Field initializers run before the constructor body, so each counter, and startTries, takes
+    ''' numTries once, when the row is created.
     ''' </summary>
     Private presentTries As Integer = CInt(mainMenuFrame.numTries.Value)
     Private pastTries As Integer = CInt(mainMenuFrame.numTries.Value)
     Private perfectTries As Integer = CInt(mainMenuFrame.numTries.Value)
     Private progTries As Integer = CInt(mainMenuFrame.numTries.Value)
+    Private startTries As Integer = CInt(mainMenuFrame.numTries.Value)
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'check if the user's choice is equal to the verb form
 
         If Not pastDone Then
             ' Counts the slot as answered only on its first attempt, while its tries counter still
-            ' equals the current numTries; later attempts and give-ups do not count again.
-            If pastTries = mainMenuFrame.numTries.Value Then
+            ' equals startTries; later attempts and give-ups do not count again.
+            If pastTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
 
@@ -137,7 +138,7 @@ Public Class UserControl1
 
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         If Not presentDone Then
-            If presentTries = mainMenuFrame.numTries.Value Then
+            If presentTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             If cbxPresSimp.Text.Equals(answers(1)) Then
@@ -164,7 +165,7 @@ Public Class UserControl1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Not perfectDone Then
-            If perfectTries = mainMenuFrame.numTries.Value Then
+            If perfectTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             If cbxPerfect.Text.Equals(answers(3)) Then
@@ -191,7 +192,7 @@ Public Class UserControl1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If Not progDone Then
-            If progTries = mainMenuFrame.numTries.Value Then
+            If progTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             If cbxProg.Text.Equals(answers(4)) Then
@@ -222,7 +223,7 @@ Public Class UserControl1
     ''' </summary>
     Private Sub btnGiveup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGiveup.Click
         If Not presentDone Then
-            If presentTries = mainMenuFrame.numTries.Value Then
+            If presentTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             cbxPresSimp.Text = answers(1) 'display the answer
@@ -235,7 +236,7 @@ Public Class UserControl1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not pastDone Then
-            If pastTries = mainMenuFrame.numTries.Value Then
+            If pastTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             cbxPastSimp.Text = answers(2) 'display the answer
@@ -248,7 +249,7 @@ Public Class UserControl1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Not perfectDone Then
-            If perfectTries = mainMenuFrame.numTries.Value Then
+            If perfectTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             cbxPerfect.Text = answers(3) 'display the answer
@@ -261,7 +262,7 @@ Public Class UserControl1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If Not progDone Then
-            If progTries = mainMenuFrame.numTries.Value Then
+            If progTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
             End If
             cbxProg.Text = answers(4) 'display the answer
