@@ -15,18 +15,16 @@ Public Class UserControl1
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        answers(1) = New String(CType(verbForms(1), Char()))
-        answers(2) = New String(CType(verbForms(2), Char()))
-        answers(3) = New String(CType(verbForms(3), Char()))
-        answers(4) = New String(CType(verbForms(4), Char()))
+        answers(1) = CStr(verbForms(1))
+        answers(2) = CStr(verbForms(2))
+        answers(3) = CStr(verbForms(3))
+        answers(4) = CStr(verbForms(4))
 
         ' A checked form is asked. An unchecked one shows its answer and is marked done at once,
         ' so its buttons and Enter key do nothing and it never changes answered or score.
         If mainMenuFrame.chkForm1.Checked Then
             If mainMenuFrame.chkLetters.Checked Then
-                Dim word As String = answers(1) 'for each letter in the word,
-                Dim letter As Char
-                For Each letter In word
+                For Each letter As Char In answers(1)
                     ' With hints on, the box starts with one "#" per letter, e.g. "went" gives
                     ' "####". The learner must overwrite these, since Text is compared as typed.
                     cbxPresSimp.Text = cbxPresSimp.Text + "#"
@@ -41,9 +39,7 @@ Public Class UserControl1
 
         If mainMenuFrame.chkForm2.Checked Then
             If mainMenuFrame.chkLetters.Checked Then
-                Dim word As String = answers(2) 'for each letter in the word,
-                Dim letter As Char
-                For Each letter In word
+                For Each letter As Char In answers(2)
                     cbxPastSimp.Text = cbxPastSimp.Text + "#"
                 Next
             End If
@@ -54,9 +50,7 @@ Public Class UserControl1
 
         If mainMenuFrame.chkForm3.Checked Then
             If mainMenuFrame.chkLetters.Checked Then
-                Dim word As String = answers(3) 'for each letter in the word,
-                Dim letter As Char
-                For Each letter In word
+                For Each letter As Char In answers(3)
                     cbxPerfect.Text = cbxPerfect.Text + "#"
                 Next
             End If
@@ -67,9 +61,7 @@ Public Class UserControl1
 
         If mainMenuFrame.chkForm4.Checked Then
             If mainMenuFrame.chkLetters.Checked Then
-                Dim word As String = answers(4) 'for each letter in the word,
-                Dim letter As Char
-                For Each letter In word
+                For Each letter As Char In answers(4)
                     cbxProg.Text = cbxProg.Text + "#"
                 Next
             End If
