@@ -27,7 +27,7 @@ Public Class MainMenu
         chklstVerbs.Items.Clear()
         If cbxGroup.SelectedItem <> "All" Then
             ' Each subgroup holds 13 verbs. For example, 30 verbs give subgroups 0 and 1 here, and
-            ' 513 adds subgroup 2 for the remaining 4.
+            ' the Mod 13 check below adds subgroup 2 for the remaining 4.
             While i < verbgrouplist.Count \ 13
                 cbxSubGroup.Items.Add(i)
                 i = i + 1
