@@ -17,12 +17,12 @@ Partial Class UserControl1
     Friend WithEvents cbxPresSimp As System.Windows.Forms.ComboBox
     Friend WithEvents btnAccept As System.Windows.Forms.Button
     Friend WithEvents btnGiveup As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btnPastAccept As System.Windows.Forms.Button
+    Friend WithEvents btnPastGiveup As System.Windows.Forms.Button
+    Friend WithEvents btnPerfectAccept As System.Windows.Forms.Button
+    Friend WithEvents btnPerfectGiveup As System.Windows.Forms.Button
+    Friend WithEvents btnProgAccept As System.Windows.Forms.Button
+    Friend WithEvents btnProgGiveup As System.Windows.Forms.Button
     Friend WithEvents cbxPastSimp As System.Windows.Forms.ComboBox
     Friend WithEvents cbxPerfect As System.Windows.Forms.ComboBox
     Friend WithEvents cbxProg As System.Windows.Forms.ComboBox
@@ -34,14 +34,14 @@ Partial Class UserControl1
         Me.cbxPresSimp = New System.Windows.Forms.ComboBox
         Me.btnAccept = New System.Windows.Forms.Button
         Me.btnGiveup = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnPastAccept = New System.Windows.Forms.Button
         Me.cbxPastSimp = New System.Windows.Forms.ComboBox
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.btnPastGiveup = New System.Windows.Forms.Button
+        Me.btnPerfectAccept = New System.Windows.Forms.Button
+        Me.btnPerfectGiveup = New System.Windows.Forms.Button
         Me.cbxPerfect = New System.Windows.Forms.ComboBox
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.Button6 = New System.Windows.Forms.Button
+        Me.btnProgAccept = New System.Windows.Forms.Button
+        Me.btnProgGiveup = New System.Windows.Forms.Button
         Me.cbxProg = New System.Windows.Forms.ComboBox
         Me.SuspendLayout()
         '
@@ -71,13 +71,13 @@ Partial Class UserControl1
         Me.btnGiveup.TabIndex = 4
         Me.btnGiveup.Text = "Give Up"
         '
-        'Button1
+        'btnPastAccept
         '
-        Me.Button1.Location = New System.Drawing.Point(368, 8)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(48, 24)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "Accept"
+        Me.btnPastAccept.Location = New System.Drawing.Point(368, 8)
+        Me.btnPastAccept.Name = "btnPastAccept"
+        Me.btnPastAccept.Size = New System.Drawing.Size(48, 24)
+        Me.btnPastAccept.TabIndex = 4
+        Me.btnPastAccept.Text = "Accept"
         '
         'cbxPastSimp
         '
@@ -87,29 +87,29 @@ Partial Class UserControl1
         Me.cbxPastSimp.Size = New System.Drawing.Size(104, 24)
         Me.cbxPastSimp.TabIndex = 3
         '
-        'Button2
+        'btnPastGiveup
         '
-        Me.Button2.Location = New System.Drawing.Point(424, 8)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(56, 24)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "Give Up"
+        Me.btnPastGiveup.Location = New System.Drawing.Point(424, 8)
+        Me.btnPastGiveup.Name = "btnPastGiveup"
+        Me.btnPastGiveup.Size = New System.Drawing.Size(56, 24)
+        Me.btnPastGiveup.TabIndex = 4
+        Me.btnPastGiveup.Text = "Give Up"
         '
-        'Button3
+        'btnPerfectAccept
         '
-        Me.Button3.Location = New System.Drawing.Point(608, 8)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(48, 24)
-        Me.Button3.TabIndex = 4
-        Me.Button3.Text = "Accept"
+        Me.btnPerfectAccept.Location = New System.Drawing.Point(608, 8)
+        Me.btnPerfectAccept.Name = "btnPerfectAccept"
+        Me.btnPerfectAccept.Size = New System.Drawing.Size(48, 24)
+        Me.btnPerfectAccept.TabIndex = 4
+        Me.btnPerfectAccept.Text = "Accept"
         '
-        'Button4
+        'btnPerfectGiveup
         '
-        Me.Button4.Location = New System.Drawing.Point(664, 8)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(56, 24)
-        Me.Button4.TabIndex = 4
-        Me.Button4.Text = "Give Up"
+        Me.btnPerfectGiveup.Location = New System.Drawing.Point(664, 8)
+        Me.btnPerfectGiveup.Name = "btnPerfectGiveup"
+        Me.btnPerfectGiveup.Size = New System.Drawing.Size(56, 24)
+        Me.btnPerfectGiveup.TabIndex = 4
+        Me.btnPerfectGiveup.Text = "Give Up"
         '
         'cbxPerfect
         '
@@ -119,21 +119,21 @@ Partial Class UserControl1
         Me.cbxPerfect.Size = New System.Drawing.Size(104, 24)
         Me.cbxPerfect.TabIndex = 3
         '
-        'Button5
+        'btnProgAccept
         '
-        Me.Button5.Location = New System.Drawing.Point(856, 8)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(48, 24)
-        Me.Button5.TabIndex = 4
-        Me.Button5.Text = "Accept"
+        Me.btnProgAccept.Location = New System.Drawing.Point(856, 8)
+        Me.btnProgAccept.Name = "btnProgAccept"
+        Me.btnProgAccept.Size = New System.Drawing.Size(48, 24)
+        Me.btnProgAccept.TabIndex = 4
+        Me.btnProgAccept.Text = "Accept"
         '
-        'Button6
+        'btnProgGiveup
         '
-        Me.Button6.Location = New System.Drawing.Point(912, 8)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(56, 24)
-        Me.Button6.TabIndex = 4
-        Me.Button6.Text = "Give Up"
+        Me.btnProgGiveup.Location = New System.Drawing.Point(912, 8)
+        Me.btnProgGiveup.Name = "btnProgGiveup"
+        Me.btnProgGiveup.Size = New System.Drawing.Size(56, 24)
+        Me.btnProgGiveup.TabIndex = 4
+        Me.btnProgGiveup.Text = "Give Up"
         '
         'cbxProg
         '
@@ -148,14 +148,14 @@ Partial Class UserControl1
         Me.Controls.Add(Me.btnAccept)
         Me.Controls.Add(Me.cbxPresSimp)
         Me.Controls.Add(Me.btnGiveup)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnPastAccept)
         Me.Controls.Add(Me.cbxPastSimp)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.btnPastGiveup)
+        Me.Controls.Add(Me.btnPerfectAccept)
+        Me.Controls.Add(Me.btnPerfectGiveup)
         Me.Controls.Add(Me.cbxPerfect)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.btnProgAccept)
+        Me.Controls.Add(Me.btnProgGiveup)
         Me.Controls.Add(Me.cbxProg)
         Me.Name = "UserControl1"
         Me.Size = New System.Drawing.Size(984, 40)

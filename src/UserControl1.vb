@@ -90,7 +90,7 @@ Public Class UserControl1
     Private progTries As Integer = CInt(mainMenuFrame.numTries.Value)
     Private startTries As Integer = CInt(mainMenuFrame.numTries.Value)
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnPastAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPastAccept.Click
         'check if the user's choice is equal to the verb form
 
         If Not pastDone Then
@@ -155,7 +155,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnPerfectAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerfectAccept.Click
         If Not perfectDone Then
             If perfectTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
@@ -182,7 +182,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub btnProgAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProgAccept.Click
         If Not progDone Then
             If progTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
@@ -226,7 +226,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnPastGiveup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPastGiveup.Click
         If Not pastDone Then
             If pastTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
@@ -239,7 +239,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub btnPerfectGiveup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerfectGiveup.Click
         If Not perfectDone Then
             If perfectTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
@@ -252,7 +252,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub btnProgGiveup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProgGiveup.Click
         If Not progDone Then
             If progTries = startTries Then
                 examFrame.answered = examFrame.answered + 1
@@ -289,7 +289,7 @@ Public Class UserControl1
         ' of this row and the following controls, so changing TabIndex values or adding controls
         ' changes where focus lands.
         If e.KeyChar.Equals(Chr(Keys.Enter)) Then
-            Button1_Click(sender, e)
+            btnPastAccept_Click(sender, e)
             ' Jumps to the next asked form in this row; when none is left, the larger counts leave
             ' the row.
             If mainMenuFrame.chkForm3.Checked = True Then
@@ -326,7 +326,7 @@ Public Class UserControl1
 
     Private Sub perfect_enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cbxPerfect.KeyPress
         If e.KeyChar.Equals(Chr(Keys.Enter)) Then
-            Button3_Click(sender, e)
+            btnPerfectAccept_Click(sender, e)
             If mainMenuFrame.chkForm4.Checked = True Then
                 SendKeys.Send("{TAB}")
             ElseIf mainMenuFrame.chkForm1.Checked = True Then
@@ -342,7 +342,7 @@ Public Class UserControl1
 
     Private Sub progressive_enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cbxProg.KeyPress
         If e.KeyChar.Equals(Chr(Keys.Enter)) Then
-            Button5_Click(sender, e)
+            btnProgAccept_Click(sender, e)
             If mainMenuFrame.chkForm1.Checked Then
                 SendKeys.Send("{TAB 9}")
             ElseIf mainMenuFrame.chkForm2.Checked = True Then

@@ -39,24 +39,24 @@ Public Class ExamTests
         Assert.Equal("", row.cbxPastSimp.Text)
 
         row.cbxPastSimp.Text = "brought"
-        row.Button1.PerformClick()
+        row.btnPastAccept.PerformClick()
         Assert.Equal(Color.LightGreen, row.cbxPastSimp.BackColor)
         Assert.Equal("2", examFrame.txtScore.Text)
         ' A done box ignores more clicks.
-        row.Button1.PerformClick()
-        row.Button2.PerformClick()
+        row.btnPastAccept.PerformClick()
+        row.btnPastGiveup.PerformClick()
         Assert.Equal(2, examFrame.score)
 
         ' A wrong form costs nothing until the last try, which charges numWrong.
         row.cbxPerfect.Text = "brang"
-        row.Button3.PerformClick()
+        row.btnPerfectAccept.PerformClick()
         Assert.Equal(2, examFrame.score)
-        row.Button3.PerformClick()
+        row.btnPerfectAccept.PerformClick()
         Assert.Equal("-1", examFrame.txtScore.Text)
-        row.Button3.PerformClick()
+        row.btnPerfectAccept.PerformClick()
         Assert.Equal(-1, examFrame.score)
 
-        row.Button6.PerformClick()
+        row.btnProgGiveup.PerformClick()
         Assert.Equal("bringing", row.cbxProg.Text)
         Assert.Equal(Color.Yellow, row.cbxProg.BackColor)
         Assert.Equal(-2, examFrame.score)
@@ -94,7 +94,7 @@ Public Class ExamTests
         Dim row As UserControl1 = examOn(menu, 1)(0)
         Assert.Equal(180000, examFrame.tmrTime.Interval)
         row.cbxPastSimp.Text = "brought"
-        row.Button1.PerformClick()
+        row.btnPastAccept.PerformClick()
         ' A shorter wait than the minutes set.
         examFrame.tmrTime.Interval = 10
         Dim exam As Exam = examFrame
