@@ -44,7 +44,7 @@ Partial Class MainMenu
         Me.chkStack = New System.Windows.Forms.CheckBox
         Me.chkTime = New System.Windows.Forms.CheckBox
         Me.Label7 = New System.Windows.Forms.Label
-        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
+        Me.numMinutes = New System.Windows.Forms.NumericUpDown
         Me.Label8 = New System.Windows.Forms.Label
         Me.btnStart = New System.Windows.Forms.Button
         Me.btnAdd = New System.Windows.Forms.Button
@@ -53,9 +53,9 @@ Partial Class MainMenu
         Me.numTries = New System.Windows.Forms.NumericUpDown
         Me.Label10 = New System.Windows.Forms.Label
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem
+        Me.mnuOptions = New System.Windows.Forms.MenuItem
+        Me.mnuBackColor = New System.Windows.Forms.MenuItem
+        Me.mnuHelp = New System.Windows.Forms.MenuItem
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.Label11 = New System.Windows.Forms.Label
@@ -64,7 +64,7 @@ Partial Class MainMenu
         CType(Me.numWrong, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.numGiveUp, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.numMinutes, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.numTries, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -269,15 +269,15 @@ Partial Class MainMenu
         Me.Label7.TabIndex = 9
         Me.Label7.Text = "Various Options"
         '
-        'NumericUpDown1
+        'numMinutes
         '
-        Me.NumericUpDown1.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.NumericUpDown1.Location = New System.Drawing.Point(520, 360)
-        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(40, 20)
-        Me.NumericUpDown1.TabIndex = 10
-        Me.NumericUpDown1.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.numMinutes.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.numMinutes.Location = New System.Drawing.Point(520, 360)
+        Me.numMinutes.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.numMinutes.Name = "numMinutes"
+        Me.numMinutes.Size = New System.Drawing.Size(40, 20)
+        Me.numMinutes.TabIndex = 10
+        Me.numMinutes.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'Label8
         '
@@ -345,23 +345,23 @@ Partial Class MainMenu
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem3})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuHelp})
         '
-        'MenuItem1
+        'mnuOptions
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem2})
-        Me.MenuItem1.Text = "Options"
+        Me.mnuOptions.Index = 0
+        Me.mnuOptions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuBackColor})
+        Me.mnuOptions.Text = "Options"
         '
-        'MenuItem2
+        'mnuBackColor
         '
-        Me.MenuItem2.Index = 0
-        Me.MenuItem2.Text = "Change Background Color"
+        Me.mnuBackColor.Index = 0
+        Me.mnuBackColor.Text = "Change Background Color"
         '
-        'MenuItem3
+        'mnuHelp
         '
-        Me.MenuItem3.Index = 1
-        Me.MenuItem3.Text = "Help"
+        Me.mnuHelp.Index = 1
+        Me.mnuHelp.Text = "Help"
         '
         'PictureBox1
         '
@@ -392,7 +392,7 @@ Partial Class MainMenu
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.btnStart)
-        Me.Controls.Add(Me.NumericUpDown1)
+        Me.Controls.Add(Me.numMinutes)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.Label4)
@@ -423,7 +423,7 @@ Partial Class MainMenu
         CType(Me.numWrong, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.numGiveUp, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.numMinutes, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.numTries, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
@@ -451,7 +451,7 @@ Partial Class MainMenu
     Friend WithEvents chkLetters As System.Windows.Forms.CheckBox
     Friend WithEvents chkStack As System.Windows.Forms.CheckBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numMinutes As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents btnStart As System.Windows.Forms.Button
     Friend WithEvents chkTime As System.Windows.Forms.CheckBox
@@ -461,10 +461,10 @@ Partial Class MainMenu
     Friend WithEvents numTries As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBackColor As System.Windows.Forms.MenuItem
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
 End Class

@@ -68,9 +68,9 @@ Public Class MainMenu
     End Sub
     Private Sub chkTime_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTime.CheckedChanged
         If chkTime.Checked Then
-            NumericUpDown1.Enabled = True
+            numMinutes.Enabled = True
         Else
-            NumericUpDown1.Enabled = False
+            numMinutes.Enabled = False
         End If
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -123,7 +123,7 @@ Public Class MainMenu
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mnuBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBackColor.Click
 
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             BackColor = ColorDialog1.Color
@@ -132,7 +132,7 @@ Public Class MainMenu
 
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub mnuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelp.Click
         Dim frameHelp As Form1 = New Form1
 
         frameHelp.Show()

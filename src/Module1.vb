@@ -66,7 +66,7 @@ Module Module1
         Next
 
         If mainMenuFrame.chkTime.Checked Then
-            examFrame.tmrTime.Interval = CInt(mainMenuFrame.NumericUpDown1.Value) * 60000
+            examFrame.tmrTime.Interval = CInt(mainMenuFrame.numMinutes.Value) * 60000
             examFrame.tmrTime.Start()
         End If
         examFrame.Show()

@@ -90,7 +90,7 @@ Public Class ExamTests
     Public Sub TimeLimitEndsTheExamWithTheScore()
         Dim menu = startProgram()
         menu.chkTime.Checked = True
-        menu.NumericUpDown1.Value = 3
+        menu.numMinutes.Value = 3
         Dim row As UserControl1 = examOn(menu, 1)(0)
         Assert.Equal(180000, examFrame.tmrTime.Interval)
         row.cbxPastSimp.Text = "brought"

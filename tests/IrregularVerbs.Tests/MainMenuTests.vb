@@ -56,14 +56,14 @@ Public Class MainMenuTests
     Public Sub ChangeBackgroundColorRecoloursTheMenu()
         Dim menu = startProgram()
         menu.ColorDialog1.Color = Color.Navy
-        answerModal(AddressOf menu.MenuItem2.PerformClick, Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+        answerModal(AddressOf menu.mnuBackColor.PerformClick, Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
         Assert.Equal(Color.Navy.ToArgb(), menu.BackColor.ToArgb())
     End Sub
 
     <Fact>
     Public Sub HelpOpensAndClosingTheMenuEndsTheProgram()
         Dim menu = startProgram()
-        menu.MenuItem3.PerformClick()
+        menu.mnuHelp.PerformClick()
         Dim help As Form1 = Application.OpenForms.OfType(Of Form1)().Single()
         Assert.Equal("Help", help.Text)
         Assert.Contains("Add / Remove verbs", help.txtHelp.Text)
